@@ -5,16 +5,16 @@ Public Class Form1
 
 
     ''' <summary>
-    ''' Returns an empty string when WMI lists no processors.
+    ''' Returns an empty string when WMI lists no processors, or none with an ID.
     ''' </summary>
     Function getCPU_ID() As String
         Dim result As String = String.Empty
         Dim mc As New ManagementClass("Win32_Processor")
         Dim moc As ManagementObjectCollection = mc.GetInstances()
         For Each mo As ManagementObject In moc
-            ' Only the first processor's ID is kept; any further processors are ignored.
+            ' Only the first processor ID found is kept; any further ones are ignored.
             If result = String.Empty Then
-                result = mo.Properties("ProcessorId").Value.ToString()
+                result = Convert.ToString(mo.Properties("ProcessorId").Value)
             End If
         Next
         Return result

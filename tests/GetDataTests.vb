@@ -23,9 +23,11 @@ Public Class GetDataTests
         form.Close()
     End Sub
 
-    <Fact>
-    Public Sub GetDataWithNoProcessorLeavesCPUidEmpty()
-        Dim form As Form1 = ClickGetData("Win32_OperatingSystem SystemDirectory=C:\Windows\system32",
+    <Theory>
+    <InlineData("")>
+    <InlineData("Win32_Processor ProcessorId")>
+    Public Sub GetDataWithNoProcessorIdLeavesCPUidEmpty(ByVal processor As String)
+        Dim form As Form1 = ClickGetData("Win32_OperatingSystem SystemDirectory=C:\Windows\system32", processor,
             "Win32_LogicalDisk DeviceID=C: VolumeSerialNumber=CCCC")
         Assert.Equal("", form.cpi.Text)
         form.Close()
