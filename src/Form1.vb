@@ -9,14 +9,14 @@ Public Class Form1
     ''' </summary>
     Function getCPU_ID() As String
         Dim result As String = String.Empty
-        Dim mc As New ManagementClass("Win32_Processor")
-        Dim moc As ManagementObjectCollection = mc.GetInstances()
-        For Each mo As ManagementObject In moc
-            ' Only the first processor ID found is kept; any further ones are ignored.
-            If result = String.Empty Then
-                result = Convert.ToString(mo.Properties("ProcessorId").Value)
-            End If
-        Next
+        Using mc As New ManagementClass("Win32_Processor"), moc As ManagementObjectCollection = mc.GetInstances()
+            For Each mo As ManagementObject In moc
+                ' Only the first processor ID found is kept; any further ones are ignored.
+                If result = String.Empty Then
+                    result = Convert.ToString(mo.Properties("ProcessorId").Value)
+                End If
+            Next
+        End Using
         Return result
     End Function
 
@@ -32,9 +32,10 @@ Public Class Form1
         Dim driveLetter As String = Environment.SystemDirectory.Substring(0, 2)
 
         Try
-            Dim disk = New _
+            Using disk = New _
               ManagementObject("Win32_LogicalDisk.DeviceID='" + driveLetter + "'")
-            serialNumber = disk.GetPropertyValue("VolumeSerialNumber").ToString
+                serialNumber = disk.GetPropertyValue("VolumeSerialNumber").ToString
+            End Using
         Catch e1 As Exception
             ' On failure the error text becomes the shown value and the form closes.
             serialNumber = e1.Message

@@ -1,5 +1,7 @@
 ' Stand-in for WMI off Windows: one instance of the repository that WMI_REPOSITORY names.
 Public Class ManagementObject
+    Implements IDisposable
+
     Private ReadOnly values As Dictionary(Of String, Object)
 
     Friend Sub New(ByVal values As Dictionary(Of String, Object))
@@ -29,4 +31,8 @@ Public Class ManagementObject
     Public Function GetPropertyValue(ByVal propertyName As String) As Object
         Return values(propertyName)
     End Function
+
+    ' Holds nothing to release.
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
 End Class

@@ -1,6 +1,6 @@
 ' Stand-in for WMI off Windows: the instances of a class, in the repository's order.
 Public Class ManagementObjectCollection
-    Implements IEnumerable
+    Implements IEnumerable, IDisposable
 
     Private ReadOnly items As List(Of ManagementObject)
 
@@ -11,4 +11,8 @@ Public Class ManagementObjectCollection
     Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
         Return items.GetEnumerator()
     End Function
+
+    ' Holds nothing to release.
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
 End Class
